@@ -122,14 +122,14 @@ Public Class Form1
 
             'CALCULATE MIN/MILE
             minMile = Math.Round((tDistanceInt / 60 / (tDistanceYards / milestoYards)), 2)  'min pace
-            ' Any pace under 60 minutes gets an hour part of 0.
+            ' Whole hours of the pace go to the hour part and the rest to minutes, so under 60 minutes it is 0.
             hrMile = minMile / 60
             If hrMile < 1 Then hrMile = 0
 
             ' This is the fractional minute in seconds, so 7.25 min gives 15 s.
             minMileremainderSECS = Math.Abs(Math.Round(((Math.Floor(minMile) - minMile) * 60), 0))
 
-            tsMile = New TimeSpan(Convert.ToInt32(hrMile), Convert.ToInt32(Math.Floor(minMile)), Convert.ToInt32(minMileremainderSECS))
+            tsMile = New TimeSpan(Convert.ToInt32(Math.Floor(hrMile)), Convert.ToInt32(Math.Floor(minMile) Mod 60), Convert.ToInt32(minMileremainderSECS))
             lbltimemileVALUE.Text = tsMile.Hours.ToString().PadLeft(2, "0") & ":" & tsMile.Minutes.ToString.PadLeft(2, "0") & ":" & tsMile.Seconds.ToString().PadLeft(2, "0")
 
             'calculate minutes/ 100 yards
@@ -152,7 +152,7 @@ Public Class Form1
 
             minKMremainderSECS = Math.Abs(Math.Round(((Math.Floor(minKM) - minKM) * 60), 0))
 
-            tsKM = New TimeSpan(Convert.ToInt32(hrSplit), Convert.ToInt32(Math.Floor(minKM)), Convert.ToInt32(minKMremainderSECS))
+            tsKM = New TimeSpan(Convert.ToInt32(Math.Floor(hrSplit)), Convert.ToInt32(Math.Floor(minKM) Mod 60), Convert.ToInt32(minKMremainderSECS))
             lbltimekmVALUE.Text = tsKM.Hours.ToString().PadLeft(2, "0") & ":" & tsKM.Minutes.ToString.PadLeft(2, "0") & ":" & tsKM.Seconds.ToString().PadLeft(2, "0")
 
             'calculate minutes/ 100m
