@@ -108,9 +108,9 @@ Public Class Form1
 
             'calculate the kmperSecond (things and then convert to KPH
             mph = Math.Round(mph * kphPace, 1)
-            ' Kilometres per hour comes from the already rounded mph. For 10 km in 1:00:00 that is
-            ' 6.2 mph, times 1.6093, which gives 10.0.
-            kph = Math.Round(mph * 1.6093, 1)
+            ' Kilometres per hour comes from the distance in km, not from the rounded mph, so 10 km
+            ' in 0:50:00 gives 12, not 12.1.
+            kph = Math.Round(tDistanceYards * (1 / kmtoMeters) * kphPace, 1)
 
             'assign values to text labels
             lbltimekmhourVALUE.Text = kph.ToString

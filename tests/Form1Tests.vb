@@ -43,7 +43,7 @@ Public Class Form1Tests
     Public Sub CalculateFillsEveryResult()
         Using f = Open()
             Enter(f, "10", "km", 0, 50, 0)
-            Assert.Equal("12.1 7.5 00:05:00 00:08:03 00:00:30 00:00:28 10 6.21 10000 10936.13", Results(f))
+            Assert.Equal("12 7.5 00:05:00 00:08:03 00:00:30 00:00:28 10 6.21 10000 10936.13", Results(f))
         End Using
     End Sub
 
