@@ -33,37 +33,36 @@ Public Class Form1
     'perform calculations
     Private Sub Calculate()
         'VARIABLE DECLARATION
-        Dim tDistanceInt As Integer 'total distance run in seconds
+        Dim tTimeSeconds As Integer 'total time run in seconds
         Dim tDistance As String 'total distance (getting text box vlaue)
         Dim tDistanceYards As Decimal  'distance in yards
         Dim kphPace As Decimal 'distance per seconds
         Dim kph As Decimal 'value
         Dim mph As Double 'value
-        Dim min400m As Decimal  'time per 400m
+        Dim min100 As Decimal  'time per 100 yd or 100 m
         Dim minKM As Decimal    'time per KM
         Dim hrMile As Decimal    'time per mile
         Dim minMile As Decimal    'time per mile
         Dim hrSplit As Decimal ' hours for the split
 
-        Dim ts400 As TimeSpan
+        Dim ts100 As TimeSpan
         Dim tsKM As TimeSpan
         Dim tsMile As TimeSpan
 
 
         Dim minKMremainderSECS As Decimal
         Dim minMileremainderSECS As Decimal
-        Dim min400mremainderSECS As Decimal
+        Dim min100remainderSECS As Decimal
 
 
         ' Every factor here is yards per unit, and the distance is held in yards from here on.
-        Dim yardsToMetersCONV As Double
-        Dim kmtoMeters As Double
+        Dim meterstoYards As Double
+        Dim kmtoYards As Double
         Dim milestoYards As Double
 
         'set converson variables
-        yardsToMetersCONV = 1.0936133
-        ' Despite its name, this is yards per km.
-        kmtoMeters = 1093.6133
+        meterstoYards = 1.0936133
+        kmtoYards = 1093.6133
         milestoYards = 1760
 
         ' Any exception in these steps is swallowed, leaving the labels as last set. Non-numeric
@@ -72,7 +71,7 @@ Public Class Form1
         Try
 
             'setting integer seconds for the time variable based on the intsetaneos scroll wheels
-            tDistanceInt = Convert.ToInt32(ddlTimeHour.Value) * 3600 + Convert.ToInt32(ddlTimeMinute.Value) * 60 + Convert.ToInt32(ddlTimeSecond.Value)
+            tTimeSeconds = Convert.ToInt32(ddlTimeHour.Value) * 3600 + Convert.ToInt32(ddlTimeMinute.Value) * 60 + Convert.ToInt32(ddlTimeSecond.Value)
 
             'initialize variables
             tDistance = ""
@@ -93,9 +92,9 @@ Public Class Form1
                 Case "yards"
                     tDistanceYards = tDistanceYards
                 Case "meters"
-                    tDistanceYards = tDistanceYards * yardsToMetersCONV
+                    tDistanceYards = tDistanceYards * meterstoYards
                 Case "km"
-                    tDistanceYards = tDistanceYards * kmtoMeters
+                    tDistanceYards = tDistanceYards * kmtoYards
                 Case "miles"
                     tDistanceYards = tDistanceYards * milestoYards
             End Select
@@ -104,24 +103,24 @@ Public Class Form1
             mph = tDistanceYards * (1 / milestoYards)
 
             'every second you move at x kmh
-            kphPace = 3600 / tDistanceInt
+            kphPace = 3600 / tTimeSeconds
 
             'calculate the kmperSecond (things and then convert to KPH
             mph = Math.Round(mph * kphPace, 1)
             ' Kilometres per hour comes from the distance in km, not from the rounded mph, so 10 km
             ' in 0:50:00 gives 12, not 12.1.
-            kph = Math.Round(tDistanceYards * (1 / kmtoMeters) * kphPace, 1)
+            kph = Math.Round(tDistanceYards * (1 / kmtoYards) * kphPace, 1)
 
             'assign values to text labels
             lbltimekmhourVALUE.Text = kph.ToString
             lbltimemphVALUE.Text = mph.ToString
-            lbldistancekmVALUE.Text = Math.Round((tDistanceYards * (1 / kmtoMeters)), 2)
+            lbldistancekmVALUE.Text = Math.Round((tDistanceYards * (1 / kmtoYards)), 2)
             lbldistancemilesVALUE.Text = Math.Round((tDistanceYards * (1 / milestoYards)), 2)
             lbldistanceyardsVALUE.Text = Math.Round((tDistanceYards), 2)
-            lbldistancemetersVALUE.Text = Math.Round((tDistanceYards * (1 / yardsToMetersCONV)), 2)
+            lbldistancemetersVALUE.Text = Math.Round((tDistanceYards * (1 / meterstoYards)), 2)
 
             'CALCULATE MIN/MILE
-            minMile = Math.Round((tDistanceInt / 60 / (tDistanceYards / milestoYards)), 2)  'min pace
+            minMile = Math.Round((tTimeSeconds / 60 / (tDistanceYards / milestoYards)), 2)  'min pace
             ' Whole hours of the pace go to the hour part and the rest to minutes, so under 60 minutes it is 0.
             hrMile = minMile / 60
             If hrMile < 1 Then hrMile = 0
@@ -133,17 +132,17 @@ Public Class Form1
             lbltimemileVALUE.Text = tsMile.Hours.ToString().PadLeft(2, "0") & ":" & tsMile.Minutes.ToString.PadLeft(2, "0") & ":" & tsMile.Seconds.ToString().PadLeft(2, "0")
 
             'calculate minutes/ 100 yards
-            min400m = Math.Round(((Math.Floor(minMile) * 60 + minMileremainderSECS) / 17.6 / 60), 2) 'min pace
+            min100 = Math.Round(((Math.Floor(minMile) * 60 + minMileremainderSECS) / 17.6 / 60), 2) 'min pace
 
             ' This pace comes from the mile pace, which is 1760 yd or 17.6 × 100 yd. At 8:00/mile,
             ' 480 / 17.6 / 60 gives 0.45 min, which is 0:27.
-            min400mremainderSECS = Math.Abs(Math.Round(((Math.Floor(min400m) - min400m) * 60), 0))
+            min100remainderSECS = Math.Abs(Math.Round(((Math.Floor(min100) - min100) * 60), 0))
 
-            ts400 = New TimeSpan(0, Convert.ToInt32(Math.Floor(min400m)), Convert.ToInt32(min400mremainderSECS))
-            lbltime100yardsVALUE.Text = ts400.Hours.ToString().PadLeft(2, "0") & ":" & ts400.Minutes.ToString.PadLeft(2, "0") & ":" & ts400.Seconds.ToString().PadLeft(2, "0")
+            ts100 = New TimeSpan(0, Convert.ToInt32(Math.Floor(min100)), Convert.ToInt32(min100remainderSECS))
+            lbltime100yardsVALUE.Text = ts100.Hours.ToString().PadLeft(2, "0") & ":" & ts100.Minutes.ToString.PadLeft(2, "0") & ":" & ts100.Seconds.ToString().PadLeft(2, "0")
 
             'calculate minutes for kilometers
-            minKM = Math.Round(((tDistanceInt / 60) / (tDistanceYards / kmtoMeters)), 2) 'min pace
+            minKM = Math.Round(((tTimeSeconds / 60) / (tDistanceYards / kmtoYards)), 2) 'min pace
 
 
             ' At 50:00 for 10 km, 3000 s / 60 / 10 gives 5.00 min/km.
@@ -156,14 +155,14 @@ Public Class Form1
             lbltimekmVALUE.Text = tsKM.Hours.ToString().PadLeft(2, "0") & ":" & tsKM.Minutes.ToString.PadLeft(2, "0") & ":" & tsKM.Seconds.ToString().PadLeft(2, "0")
 
             'calculate minutes/ 100m
-            min400m = Math.Round(((Math.Floor(minMile) * 60 + minMileremainderSECS) / 16.093 / 60), 2) 'min pace
+            min100 = Math.Round(((Math.Floor(minMile) * 60 + minMileremainderSECS) / 16.093 / 60), 2) 'min pace
 
             ' This divides by 16.093 because a mile is 1609.3 m. At 8:00/mile, 480 / 16.093 / 60
             ' gives 0.50 min, which is 0:30.
-            min400mremainderSECS = Math.Abs(Math.Round(((Math.Floor(min400m) - min400m) * 60), 0))
+            min100remainderSECS = Math.Abs(Math.Round(((Math.Floor(min100) - min100) * 60), 0))
 
-            ts400 = New TimeSpan(0, Convert.ToInt32(Math.Floor(min400m)), Convert.ToInt32(min400mremainderSECS))
-            lbltime100mVALUE.Text = ts400.Hours.ToString().PadLeft(2, "0") & ":" & ts400.Minutes.ToString.PadLeft(2, "0") & ":" & ts400.Seconds.ToString().PadLeft(2, "0")
+            ts100 = New TimeSpan(0, Convert.ToInt32(Math.Floor(min100)), Convert.ToInt32(min100remainderSECS))
+            lbltime100mVALUE.Text = ts100.Hours.ToString().PadLeft(2, "0") & ":" & ts100.Minutes.ToString.PadLeft(2, "0") & ":" & ts100.Seconds.ToString().PadLeft(2, "0")
 
         Catch ex As Exception
 
