@@ -34,7 +34,6 @@ Public Class Form1
     Private Sub Calculate()
         'VARIABLE DECLARATION
         Dim tTimeSeconds As Integer 'total time run in seconds
-        Dim tDistance As String 'total distance (getting text box vlaue)
         Dim tDistanceYards As Decimal  'distance in yards
         Dim kphPace As Decimal 'distance per seconds
         Dim kph As Decimal 'value
@@ -73,21 +72,13 @@ Public Class Form1
             'setting integer seconds for the time variable based on the intsetaneos scroll wheels
             tTimeSeconds = Convert.ToInt32(ddlTimeHour.Value) * 3600 + Convert.ToInt32(ddlTimeMinute.Value) * 60 + Convert.ToInt32(ddlTimeSecond.Value)
 
-            'initialize variables
-            tDistance = ""
-            tDistanceYards = 0
-
-            'set tDistance to value of the txtdistance selected 
-            'set value in text box
-            tDistance = txtdistance.Text
-
             ' The text is converted to Decimal under the current culture's number format.
-            tDistanceYards = tDistance
+            tDistanceYards = txtdistance.Text
 
             ' Matches the item text exactly, so the strings added in SetMetrics must stay the
             ' same. Any other text leaves the number as entered and treats it as yards.
-            Select Case ddlMetric.Text.ToString
-                'if yards selected...then just move the tDistance value into the tdistanceyard value 
+            Select Case ddlMetric.Text
+                'if yards selected...then just keep the tDistanceYards value
                 'otherwise based on what is selected....convert to yards
                 Case "yards"
                     tDistanceYards = tDistanceYards
