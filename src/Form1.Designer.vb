@@ -68,7 +68,7 @@ Partial Class Form1
         Me.Button4 = New System.Windows.Forms.Button()
         Me.Button5 = New System.Windows.Forms.Button()
         Me.Button6 = New System.Windows.Forms.Button()
-        Me.btn400m = New System.Windows.Forms.Button()
+        Me.btn2_5km = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label14 = New System.Windows.Forms.Label()
@@ -495,7 +495,7 @@ Partial Class Form1
         Me.Panel4.Controls.Add(Me.Button4)
         Me.Panel4.Controls.Add(Me.Button5)
         Me.Panel4.Controls.Add(Me.Button6)
-        Me.Panel4.Controls.Add(Me.btn400m)
+        Me.Panel4.Controls.Add(Me.btn2_5km)
         Me.Panel4.Controls.Add(Me.Button2)
         Me.Panel4.Controls.Add(Me.Button1)
         Me.Panel4.Controls.Add(Me.Label14)
@@ -644,16 +644,16 @@ Partial Class Form1
         Me.Button6.Text = "750m (0.47mi)"
         Me.Button6.UseVisualStyleBackColor = True
         '
-        'btn400m
+        'btn2_5km
         '
-        Me.btn400m.AccessibleDescription = "2.5km"
-        Me.btn400m.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn400m.Location = New System.Drawing.Point(337, 75)
-        Me.btn400m.Name = "btn400m"
-        Me.btn400m.Size = New System.Drawing.Size(63, 56)
-        Me.btn400m.TabIndex = 38
-        Me.btn400m.Text = "2.5km (1.5mi)"
-        Me.btn400m.UseVisualStyleBackColor = True
+        Me.btn2_5km.AccessibleDescription = "2.5km"
+        Me.btn2_5km.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btn2_5km.Location = New System.Drawing.Point(337, 75)
+        Me.btn2_5km.Name = "btn2_5km"
+        Me.btn2_5km.Size = New System.Drawing.Size(63, 56)
+        Me.btn2_5km.TabIndex = 38
+        Me.btn2_5km.Text = "2.5km (1.5mi)"
+        Me.btn2_5km.UseVisualStyleBackColor = True
         '
         'Button2
         '
@@ -849,7 +849,7 @@ Partial Class Form1
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents btn400m As System.Windows.Forms.Button
+    Friend WithEvents btn2_5km As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label14 As System.Windows.Forms.Label

@@ -171,7 +171,7 @@ Public Class Form1
     End Sub
 
     'predefined distances
-    Private Sub Button1_Click(sender As Object, e As System.EventArgs) Handles btn400m.Click, Button1.Click, Button2.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click
+    Private Sub PresetButton_Click(sender As Object, e As System.EventArgs) Handles btn2_5km.Click, Button1.Click, Button2.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click, Button13.Click, Button14.Click, Button15.Click
         Dim btSender As Button
 
         ' Every control this handler is attached to is a Button.
@@ -180,8 +180,8 @@ Public Class Form1
         'initialize the drop down
         ddlMetric.Text = "km"
 
-        ' The preset is chosen by AccessibleDescription, not by Name or Text, so btn400m carries
-        ' "2.5km". Unless a case switches to meters, the unit stays km.
+        ' The preset is chosen by AccessibleDescription, not by Name or Text. Unless a case
+        ' switches to meters, the unit stays km.
         Select Case btSender.AccessibleDescription
             Case "400m"
                 txtdistance.Text = "400"

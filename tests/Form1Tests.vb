@@ -64,7 +64,7 @@ Public Class Form1Tests
             Enter(f, "", "yards", 0, 50, 0)
             CType(C(f, "Button1"), Button).PerformClick()
             Assert.Equal("400 meters 400", C(f, "txtdistance").Text & " " & C(f, "ddlMetric").Text & " " & C(f, "lbldistancemetersVALUE").Text)
-            CType(C(f, "btn400m"), Button).PerformClick()
+            CType(C(f, "btn2_5km"), Button).PerformClick()
             Assert.Equal("2.5 km 2.5", C(f, "txtdistance").Text & " " & C(f, "ddlMetric").Text & " " & C(f, "lbldistancekmVALUE").Text)
         End Using
     End Sub
