@@ -7,22 +7,22 @@ Public Class Form1Tests
         Return f
     End Function
 
-    Private Shared Function C(f As Form, name As String) As Control
+    Private Shared Function Find(f As Form, name As String) As Control
         Return f.Controls.Find(name, True)(0)
     End Function
 
     Private Shared Sub Enter(f As Form, distance As String, unit As String, h As Integer, m As Integer, s As Integer)
-        CType(C(f, "ddlTimeHour"), NumericUpDown).Value = h
-        CType(C(f, "ddlTimeMinute"), NumericUpDown).Value = m
-        CType(C(f, "ddlTimeSecond"), NumericUpDown).Value = s
-        C(f, "ddlMetric").Text = unit
-        C(f, "txtdistance").Text = distance
+        CType(Find(f, "ddlTimeHour"), NumericUpDown).Value = h
+        CType(Find(f, "ddlTimeMinute"), NumericUpDown).Value = m
+        CType(Find(f, "ddlTimeSecond"), NumericUpDown).Value = s
+        Find(f, "ddlMetric").Text = unit
+        Find(f, "txtdistance").Text = distance
     End Sub
 
     Private Shared Function Results(f As Form) As String
         Dim names() As String = {"lbltimekmhourVALUE", "lbltimemphVALUE", "lbltimekmVALUE", "lbltimemileVALUE", "lbltime100mVALUE",
                                  "lbltime100yardsVALUE", "lbldistancekmVALUE", "lbldistancemilesVALUE", "lbldistancemetersVALUE", "lbldistanceyardsVALUE"}
-        Return String.Join(" ", names.Select(Function(n) C(f, n).Text))
+        Return String.Join(" ", names.Select(Function(n) Find(f, n).Text))
     End Function
 
     <Fact>
@@ -35,7 +35,7 @@ Public Class Form1Tests
         End Try
         Using f = Open()
             Assert.Equal("TriCalc", f.Text)
-            Assert.Equal({"yards", "meters", "miles", "km"}, CType(C(f, "ddlMetric"), ComboBox).Items.Cast(Of String)())
+            Assert.Equal({"yards", "meters", "miles", "km"}, CType(Find(f, "ddlMetric"), ComboBox).Items.Cast(Of String)())
         End Using
     End Sub
 
@@ -51,10 +51,10 @@ Public Class Form1Tests
     Public Sub PaceOfAnHourOrMoreCountsTheHourOnce()
         Using f = Open()
             Enter(f, "1", "miles", 2, 0, 0)
-            Assert.Equal("02:00:00", C(f, "lbltimemileVALUE").Text)
+            Assert.Equal("02:00:00", Find(f, "lbltimemileVALUE").Text)
             Enter(f, "1", "km", 1, 30, 0)
-            Assert.Equal("01:30:00", C(f, "lbltimekmVALUE").Text)
-            Assert.Equal("02:24:50", C(f, "lbltimemileVALUE").Text)
+            Assert.Equal("01:30:00", Find(f, "lbltimekmVALUE").Text)
+            Assert.Equal("02:24:50", Find(f, "lbltimemileVALUE").Text)
         End Using
     End Sub
 
@@ -62,10 +62,10 @@ Public Class Form1Tests
     Public Sub PresetButtonsSetDistanceAndUnit()
         Using f = Open()
             Enter(f, "", "yards", 0, 50, 0)
-            CType(C(f, "Button1"), Button).PerformClick()
-            Assert.Equal("400 meters 400", C(f, "txtdistance").Text & " " & C(f, "ddlMetric").Text & " " & C(f, "lbldistancemetersVALUE").Text)
-            CType(C(f, "btn2_5km"), Button).PerformClick()
-            Assert.Equal("2.5 km 2.5", C(f, "txtdistance").Text & " " & C(f, "ddlMetric").Text & " " & C(f, "lbldistancekmVALUE").Text)
+            CType(Find(f, "Button1"), Button).PerformClick()
+            Assert.Equal("400 meters 400", Find(f, "txtdistance").Text & " " & Find(f, "ddlMetric").Text & " " & Find(f, "lbldistancemetersVALUE").Text)
+            CType(Find(f, "btn2_5km"), Button).PerformClick()
+            Assert.Equal("2.5 km 2.5", Find(f, "txtdistance").Text & " " & Find(f, "ddlMetric").Text & " " & Find(f, "lbldistancekmVALUE").Text)
         End Using
     End Sub
 
@@ -74,9 +74,9 @@ Public Class Form1Tests
         Using f = Open()
             Enter(f, "10", "km", 0, 50, 0)
             Dim before = Results(f)
-            C(f, "txtdistance").Text = "ten"
+            Find(f, "txtdistance").Text = "ten"
             Assert.Equal(before, Results(f))
-            C(f, "txtdistance").Text = ""
+            Find(f, "txtdistance").Text = ""
             Assert.Equal(before, Results(f))
             Enter(f, "20", "km", 0, 0, 0)
             Assert.Equal(before, Results(f))
@@ -89,7 +89,7 @@ Public Class Form1Tests
             For Each t In {"100 yards 100", "100 meters 109.36", "1 miles 1760", "1 km 1093.61", "100 furlongs 100"}
                 Dim p = t.Split(" "c)
                 Enter(f, p(0), p(1), 1, 0, 0)
-                Assert.Equal(p(2), C(f, "lbldistanceyardsVALUE").Text)
+                Assert.Equal(p(2), Find(f, "lbldistanceyardsVALUE").Text)
             Next
         End Using
     End Sub
