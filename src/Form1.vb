@@ -35,7 +35,7 @@ Public Class Form1
         'VARIABLE DECLARATION
         Dim tTimeSeconds As Integer 'total time run in seconds
         Dim tDistanceYards As Decimal  'distance in yards
-        Dim kphPace As Decimal 'distance per seconds
+        Dim finishesPerHour As Decimal 'finish times in an hour
         Dim kph As Decimal 'value
         Dim mph As Double 'value
         Dim min100 As Decimal  'time per 100 yd or 100 m
@@ -93,14 +93,14 @@ Public Class Form1
             'convert distance value to miles (value)
             mph = tDistanceYards * (1 / milestoYards)
 
-            'every second you move at x kmh
-            kphPace = 3600 / tTimeSeconds
+            'how many finish times fit in an hour
+            finishesPerHour = 3600 / tTimeSeconds
 
             'calculate the kmperSecond (things and then convert to KPH
-            mph = Math.Round(mph * kphPace, 1)
+            mph = Math.Round(mph * finishesPerHour, 1)
             ' Kilometres per hour comes from the distance in km, not from the rounded mph, so 10 km
             ' in 0:50:00 gives 12, not 12.1.
-            kph = Math.Round(tDistanceYards * (1 / kmtoYards) * kphPace, 1)
+            kph = Math.Round(tDistanceYards * (1 / kmtoYards) * finishesPerHour, 1)
 
             'assign values to text labels
             lbltimekmhourVALUE.Text = kph.ToString
